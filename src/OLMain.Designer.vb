@@ -17,6 +17,7 @@ Partial Class OLMain
     End Sub
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
+    Public WithEvents Command3 As System.Windows.Forms.Button
     Public WithEvents Command2 As System.Windows.Forms.Button
     Public WithEvents Text1 As System.Windows.Forms.TextBox
     Public WithEvents Label2 As System.Windows.Forms.Label
@@ -24,10 +25,19 @@ Partial Class OLMain
     'It can be modified using the Windows Form Designer.
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.Command3 = New System.Windows.Forms.Button
         Me.Command2 = New System.Windows.Forms.Button
         Me.Text1 = New System.Windows.Forms.TextBox
         Me.Label2 = New System.Windows.Forms.Label
         Me.SuspendLayout()
+        '
+        'Command3
+        '
+        Me.Command3.Location = New System.Drawing.Point(400, 216)
+        Me.Command3.Name = "Command3"
+        Me.Command3.Size = New System.Drawing.Size(97, 33)
+        Me.Command3.TabIndex = 4
+        Me.Command3.Text = "S&ettings"
         '
         'Command2
         '
@@ -59,6 +69,7 @@ Partial Class OLMain
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(501, 465)
+        Me.Controls.Add(Me.Command3)
         Me.Controls.Add(Me.Command2)
         Me.Controls.Add(Me.Text1)
         Me.Controls.Add(Me.Label2)

@@ -7,7 +7,17 @@ Friend Class OLMain
         Frm.ShowDialog(Me)
     End Sub
 
+    Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command3.Click
+        Dim Frm As New OLSettings
+        Frm.ShowDialog(Me)
+    End Sub
+
     Private Sub OLMain_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         myFrmRef = Me
+        Account = GetValue(RegistryKeyString, "Account")
+        Password = MyDecrypt(GetValue(RegistryKeyString, "Password"))
+        EMailAddress = GetValue(RegistryKeyString, "EMailAddress")
+        MailServer = GetValue(RegistryKeyString, "MailServer")
+        FromName = GetValue(RegistryKeyString, "FromName")
     End Sub
 End Class
