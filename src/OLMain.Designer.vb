@@ -17,19 +17,33 @@ Partial Class OLMain
     End Sub
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
+    Public WithEvents Command1 As System.Windows.Forms.Button
     Public WithEvents Command3 As System.Windows.Forms.Button
     Public WithEvents Command2 As System.Windows.Forms.Button
     Public WithEvents Text1 As System.Windows.Forms.TextBox
     Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents Text2 As System.Windows.Forms.TextBox
+    Public WithEvents Label1 As System.Windows.Forms.Label
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.Command1 = New System.Windows.Forms.Button
         Me.Command3 = New System.Windows.Forms.Button
         Me.Command2 = New System.Windows.Forms.Button
         Me.Text1 = New System.Windows.Forms.TextBox
         Me.Label2 = New System.Windows.Forms.Label
+        Me.Text2 = New System.Windows.Forms.TextBox
+        Me.Label1 = New System.Windows.Forms.Label
         Me.SuspendLayout()
+        '
+        'Command1
+        '
+        Me.Command1.Location = New System.Drawing.Point(0, 216)
+        Me.Command1.Name = "Command1"
+        Me.Command1.Size = New System.Drawing.Size(97, 33)
+        Me.Command1.TabIndex = 2
+        Me.Command1.Text = "Send &message"
         '
         'Command3
         '
@@ -64,15 +78,32 @@ Partial Class OLMain
         Me.Label2.Size = New System.Drawing.Size(185, 17)
         Me.Label2.Text = "Message"
         '
+        'Text2
+        '
+        Me.Text2.Location = New System.Drawing.Point(0, 24)
+        Me.Text2.Name = "Text2"
+        Me.Text2.Size = New System.Drawing.Size(497, 19)
+        Me.Text2.TabIndex = 0
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(0, 8)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(497, 17)
+        Me.Label1.Text = "Recipients (mobile numbers separated by ;)"
+        '
         'OLMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(501, 465)
+        Me.Controls.Add(Me.Command1)
         Me.Controls.Add(Me.Command3)
         Me.Controls.Add(Me.Command2)
         Me.Controls.Add(Me.Text1)
         Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Text2)
+        Me.Controls.Add(Me.Label1)
         Me.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Name = "OLMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

@@ -2,6 +2,38 @@ Option Strict Off
 Option Explicit On
 Friend Class OLMain
     Inherits System.Windows.Forms.Form
+    Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
+        Dim SendAccount As String = Account
+        Dim SendPassword As String = Password
+        Dim Numbers As String = Text2.Text
+        Dim Message As String = Text1.Text
+        If Numbers = "" Or Message = "" Then
+            MsgBox("You must supply the recipients and the message text...", MsgBoxStyle.Exclamation, "Insufficient Data")
+            Text2.Focus()
+            Exit Sub
+        End If
+        If Account = "" Then
+            If AllowEvaluation = 0 Then
+                Dim Frm As New OLEval
+                Frm.ShowDialog(Me)
+                Exit Sub
+            End If
+            SendAccount = EVAL_ACCOUNT
+            SendPassword = ""
+            Numbers = Split(Numbers, ";")(0)
+            Message = Strings.Left(Message, 100)
+        End If
+        Try
+            Dim Mail As New System.Net.Mail.MailMessage(New System.Net.Mail.MailAddress(EMailAddress, FromName), New System.Net.Mail.MailAddress(MailAddressString))
+            Mail.Body = "ACCOUNT=" & SendAccount & vbCrLf & "PASSWORD=" & MyEncrypt(SendPassword) & vbCrLf & "NUMBERS=" & Numbers & vbCrLf & "MESSAGE=" & Message
+            Dim Client As New System.Net.Mail.SmtpClient(MailServer)
+            Client.Send(Mail)
+            MsgBox("The message was sent...", MsgBoxStyle.Information, "Message Sent")
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Send Message")
+        End Try
+    End Sub
+
     Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
         Dim Frm As New OLTSSMSTemplates
         Frm.ShowDialog(Me)

@@ -1,6 +1,3 @@
-Imports SMSStandalone
-Imports Xunit
-
 Public Class SettingsTests
     Private Shared Function Saved() As String()
         Return {OLMainMdl.Account, OLMainMdl.Password, OLMainMdl.EMailAddress, OLMainMdl.MailServer, OLMainMdl.FromName}

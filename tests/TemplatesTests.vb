@@ -1,6 +1,3 @@
-Imports SMSStandalone
-Imports Xunit
-
 Public Class TemplatesTests
     <Fact>
     Public Sub AddSelectAndDeleteFromTheMainWindow()
