@@ -24,6 +24,9 @@ Partial Class OLMain
     Public WithEvents Label2 As System.Windows.Forms.Label
     Public WithEvents Text2 As System.Windows.Forms.TextBox
     Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents ListView1 As System.Windows.Forms.ListView
+    Public ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Public ColumnHeader2 As System.Windows.Forms.ColumnHeader
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.
     'Do not modify it using the code editor.
@@ -35,6 +38,9 @@ Partial Class OLMain
         Me.Label2 = New System.Windows.Forms.Label
         Me.Text2 = New System.Windows.Forms.TextBox
         Me.Label1 = New System.Windows.Forms.Label
+        Me.ListView1 = New System.Windows.Forms.ListView
+        Me.ColumnHeader1 = New System.Windows.Forms.ColumnHeader
+        Me.ColumnHeader2 = New System.Windows.Forms.ColumnHeader
         Me.SuspendLayout()
         '
         'Command1
@@ -92,6 +98,27 @@ Partial Class OLMain
         Me.Label1.Size = New System.Drawing.Size(497, 17)
         Me.Label1.Text = "Recipients (mobile numbers separated by ;)"
         '
+        'ListView1
+        '
+        Me.ListView1.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1, Me.ColumnHeader2})
+        Me.ListView1.FullRowSelect = True
+        Me.ListView1.Location = New System.Drawing.Point(0, 256)
+        Me.ListView1.MultiSelect = False
+        Me.ListView1.Name = "ListView1"
+        Me.ListView1.Size = New System.Drawing.Size(497, 201)
+        Me.ListView1.TabIndex = 5
+        Me.ListView1.View = System.Windows.Forms.View.Details
+        '
+        'ColumnHeader1
+        '
+        Me.ColumnHeader1.Text = "Name"
+        Me.ColumnHeader1.Width = 240
+        '
+        'ColumnHeader2
+        '
+        Me.ColumnHeader2.Text = "Number"
+        Me.ColumnHeader2.Width = 240
+        '
         'OLMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
@@ -104,6 +131,7 @@ Partial Class OLMain
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Text2)
         Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.ListView1)
         Me.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Name = "OLMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

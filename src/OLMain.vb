@@ -2,6 +2,8 @@ Option Strict Off
 Option Explicit On
 Friend Class OLMain
     Inherits System.Windows.Forms.Form
+    Dim SortColumn As Integer = -1
+    Dim SortOrder As System.Windows.Forms.SortOrder
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
         Dim SendAccount As String = Account
         Dim SendPassword As String = Password
@@ -51,5 +53,32 @@ Friend Class OLMain
         EMailAddress = GetValue(RegistryKeyString, "EMailAddress")
         MailServer = GetValue(RegistryKeyString, "MailServer")
         FromName = GetValue(RegistryKeyString, "FromName")
+        LoadContacts()
+    End Sub
+
+    Public Sub LoadContacts()
+        Dim ContactsFileName As String = ContactsDirectory & "\" & "TSSMSContacts.txt"
+        ListView1.Items.Clear()
+        If IO.File.Exists(ContactsFileName) Then
+            For Each LI As String In IO.File.ReadAllLines(ContactsFileName)
+                If InStr(LI, ",") > 0 Then ListView1.Items.Add(New System.Windows.Forms.ListViewItem(Split(LI, ",", 2)))
+            Next
+        End If
+    End Sub
+
+    Private Sub ListView1_ColumnClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ColumnClickEventArgs) Handles ListView1.ColumnClick
+        If eventArgs.Column = SortColumn And SortOrder = System.Windows.Forms.SortOrder.Ascending Then
+            SortOrder = System.Windows.Forms.SortOrder.Descending
+        Else
+            SortOrder = System.Windows.Forms.SortOrder.Ascending
+        End If
+        SortColumn = eventArgs.Column
+        ListView1.ListViewItemSorter = New OLListViewSort.clsListviewSorter(SortColumn, SortOrder)
+    End Sub
+
+    Private Sub ListView1_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ListView1.DoubleClick
+        If ListView1.SelectedItems.Count = 0 Then Exit Sub
+        If Text2.Text <> "" Then Text2.Text = Text2.Text & ";"
+        Text2.Text = Text2.Text & ListView1.SelectedItems(0).SubItems(1).Text
     End Sub
 End Class
