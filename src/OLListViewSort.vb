@@ -46,8 +46,8 @@ Public Class OLListViewSort
                 ' A numeric comparison takes priority over a date comparison. Both values must
                 ' qualify, so a mixed pair such as "10" and "abc" is compared as text.
                 If (IsNumeric(Itemx) And IsNumeric(Itemy)) Then
-                    Dim x1 As Double = Val(Itemx)
-                    Return x1.CompareTo(Val(Itemy))
+                    Dim x1 As Double = CDbl(Itemx)
+                    Return x1.CompareTo(CDbl(Itemy))
                 ElseIf (IsDate(Itemx) And IsDate(Itemy)) Then
                     Dim x1 As DateTime = DateTime.Parse(Itemx)
                     Return x1.CompareTo(DateTime.Parse(Itemy))
@@ -58,8 +58,8 @@ Public Class OLListViewSort
             Else
                 ' Descending order swaps the two operands instead of negating the result.
                 If (IsNumeric(Itemx) And IsNumeric(Itemy)) Then
-                    Dim x1 As Double = Val(Itemy)
-                    Return x1.CompareTo(Val(Itemx))
+                    Dim x1 As Double = CDbl(Itemy)
+                    Return x1.CompareTo(CDbl(Itemx))
                 ElseIf (IsDate(Itemx) And IsDate(Itemy)) Then
                     Dim x1 As DateTime = DateTime.Parse(Itemy)
                     Return x1.CompareTo(DateTime.Parse(Itemx))

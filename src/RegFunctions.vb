@@ -19,7 +19,7 @@ Module RegFunctions
 
             myKey = Registry.CurrentUser.OpenSubKey("SOFTWARE", True)
 
-            myKey.CreateSubKey(sNewKeyName)
+            myKey.CreateSubKey(sNewKeyName).Close()
             myKey.Close()
 
             CreateNewKey = 1
