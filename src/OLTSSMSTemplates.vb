@@ -28,7 +28,7 @@ Friend Class OLTSSMSTemplates
         TNCnt = TNCnt + 1
         ReDim Preserve TNA(TNCnt)
         ReDim Preserve TNL(TNCnt)
-        TNA(TNCnt - 1) = Replace(Text1.Text, Chr(13) & Chr(10), " ")
+        TNA(TNCnt - 1) = Replace(Text1.Text, vbCrLf, " ")
         TNL(TNCnt - 1) = "%LABEL%" & Text2.Text
         SaveTemplates()
         LoadTemplates()
@@ -82,7 +82,7 @@ Friend Class OLTSSMSTemplates
                 SRdr.Close()
             End If
         Catch ex As Exception
-            MsgBox(ex.Message & Chr(13) & Chr(10) & TemplateFileName & Chr(13) & Chr(10) & "The template file could not be accessed...", MsgBoxStyle.Exclamation, "Open Template File")
+            MsgBox(ex.Message & vbCrLf & TemplateFileName & vbCrLf & "The template file could not be accessed...", MsgBoxStyle.Exclamation, "Open Template File")
         End Try
     End Sub
 
@@ -98,7 +98,7 @@ Friend Class OLTSSMSTemplates
             Next
             SavRdr.Close()
         Catch ex As Exception
-            MsgBox(ex.Message & Chr(13) & Chr(10) & TemplateFileName & Chr(13) & Chr(10) & "Possibly you do not have sufficient permission...", MsgBoxStyle.Exclamation, "Save Template File")
+            MsgBox(ex.Message & vbCrLf & TemplateFileName & vbCrLf & "Possibly you do not have sufficient permission...", MsgBoxStyle.Exclamation, "Save Template File")
         End Try
     End Sub
 
