@@ -46,11 +46,9 @@ Public Class OLListViewSort
                 ' A numeric comparison takes priority over a date comparison. Both values must
                 ' qualify, so a mixed pair such as "10" and "abc" is compared as text.
                 If (IsNumeric(Itemx) And IsNumeric(Itemy)) Then
-                    Dim x1 As Double = CDbl(Itemx)
-                    Return x1.CompareTo(CDbl(Itemy))
+                    Return CDbl(Itemx).CompareTo(CDbl(Itemy))
                 ElseIf (IsDate(Itemx) And IsDate(Itemy)) Then
-                    Dim x1 As DateTime = DateTime.Parse(Itemx)
-                    Return x1.CompareTo(DateTime.Parse(Itemy))
+                    Return DateTime.Parse(Itemx).CompareTo(DateTime.Parse(Itemy))
                 Else
                     ' Uses a case-sensitive comparison in the current culture.
                     Return String.Compare(Itemx, Itemy)
@@ -58,11 +56,9 @@ Public Class OLListViewSort
             Else
                 ' Descending order swaps the two operands instead of negating the result.
                 If (IsNumeric(Itemx) And IsNumeric(Itemy)) Then
-                    Dim x1 As Double = CDbl(Itemy)
-                    Return x1.CompareTo(CDbl(Itemx))
+                    Return CDbl(Itemy).CompareTo(CDbl(Itemx))
                 ElseIf (IsDate(Itemx) And IsDate(Itemy)) Then
-                    Dim x1 As DateTime = DateTime.Parse(Itemy)
-                    Return x1.CompareTo(DateTime.Parse(Itemx))
+                    Return DateTime.Parse(Itemy).CompareTo(DateTime.Parse(Itemx))
                 Else
                     Return String.Compare(Itemy, Itemx)
                 End If

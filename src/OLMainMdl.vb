@@ -20,20 +20,17 @@ Module OLMainMdl
 
     Public Function MyDecrypt(ByRef inpw As String) As String
         Dim inp() As Byte
-        Dim pw, s As String
+        Dim pw As String
         Dim v As Short
         Dim i, n As Integer
-        s = inpw
         pw = "ENCRYPTION-KEY-PLACEHOLDER-000000" '-- the key
         v = 1
 
-        n = Len(s)
+        n = Len(inpw)
         ReDim inp(n \ 2 - 1)
         For i = 1 To n Step 2
-            inp(i \ 2) = CType("&H" & Mid(s, i, 2), Byte)
+            inp(i \ 2) = CType("&H" & Mid(inpw, i, 2), Byte)
         Next
-        s = System.Text.Encoding.Unicode.GetString(inp)
-        v = 1
         MyDecrypt = ""
         For i = 0 To UBound(inp)
             MyDecrypt = MyDecrypt & Chr(inp(i) - Asc(Mid(pw, v, 1)))
@@ -43,9 +40,8 @@ Module OLMainMdl
     End Function
 
     Public Function MyEncrypt(ByRef inpw As String) As String
-        Dim inp() As Byte
         Dim pw, s As String
-        Dim v, i, n As Integer
+        Dim v, i As Integer
 
         pw = "ENCRYPTION-KEY-PLACEHOLDER-000000" '-- the key
         v = 1                                   '-- index through pw

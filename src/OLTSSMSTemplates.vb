@@ -73,9 +73,7 @@ Friend Class OLTSSMSTemplates
                             ReDim Preserve TNL(TNCnt)
                             TNL(TNCnt - 1) = LI
                             List1.Items.Add(Replace(LI, "%LABEL%", ""))
-                            LI = ""
-                            LI = SRdr.ReadLine
-                            TNA(TNCnt - 1) = LI
+                            TNA(TNCnt - 1) = SRdr.ReadLine
                         End If
                     End If
                 Loop
