@@ -85,16 +85,16 @@ Friend Class OLTSSMSTemplates
     End Sub
 
     Public Sub SaveTemplates()
-        Dim SavRdr As IO.StreamWriter
+        Dim SavWtr As IO.StreamWriter
         Try
-            SavRdr = New IO.StreamWriter(TemplateFileName, False)
+            SavWtr = New IO.StreamWriter(TemplateFileName, False)
             For X As Short = 0 To TNCnt - 1
                 If TNA(X) <> "**DELETED**" Then
-                    SavRdr.WriteLine(TNL(X))
-                    SavRdr.WriteLine(TNA(X))
+                    SavWtr.WriteLine(TNL(X))
+                    SavWtr.WriteLine(TNA(X))
                 End If
             Next
-            SavRdr.Close()
+            SavWtr.Close()
         Catch ex As Exception
             MsgBox(ex.Message & vbCrLf & TemplateFileName & vbCrLf & "Possibly you do not have sufficient permission...", MsgBoxStyle.Exclamation, "Save Template File")
         End Try
