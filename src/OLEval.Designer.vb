@@ -67,7 +67,7 @@
 	Text1.ForeColor = System.Drawing.SystemColors.WindowText
 	Text1.HideSelection = True
 	Text1.ReadOnly = False
-	Text1.Maxlength = 0
+	Text1.MaxLength = 0
 	Text1.Cursor = System.Windows.Forms.Cursors.IBeam
 	Text1.RightToLeft = System.Windows.Forms.RightToLeft.No
 	Text1.ScrollBars = System.Windows.Forms.ScrollBars.None
